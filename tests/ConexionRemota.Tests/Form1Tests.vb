@@ -1,0 +1,71 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>Each button of Form1, clicked on the shown form against the stand-in.</summary>
+<Collection("Servicio")>
+Public Class Form1Tests
+
+    Private Shared ReadOnly Base As String = AppDomain.CurrentDomain.BaseDirectory
+
+    ''' <summary>The paths Form1 writes to, built the way Form1 builds them.</summary>
+    Private Shared ReadOnly ArchivoXML As String = String.Concat(Base, "\MiXML_Timbrado_WS32Nueva.xml")
+    Private Shared ReadOnly ArchivoCBB As String = String.Concat(Base, "\CBBGenerado.jpg")
+
+    Private Shared Function Pulsar(boton As String) As String
+        File.Delete(ArchivoXML)
+        File.Delete(ArchivoCBB)
+        Using ventana As New Form1()
+            ventana.Show()
+            CType(ventana.Controls(boton), Button).PerformClick()
+            Return ventana.Controls("TextBox_RespuestaServicio").Text
+        End Using
+    End Function
+
+    Private Shared Function EsJPEG(ruta As String) As Boolean
+        Dim bytes = File.ReadAllBytes(ruta)
+        Return bytes.Length > 3 AndAlso bytes(0) = &HFF AndAlso bytes(1) = &HD8 AndAlso bytes(2) = &HFF
+    End Function
+
+    <Fact>
+    Public Sub EmitirCFDi_GuardaElXMLTimbradoYElCBB()
+        Dim texto = Pulsar("Button_EmitirCFDi")
+
+        Assert.StartsWith("Operacion Exitosa: True", texto)
+        Assert.Contains("XML Incluido", texto)
+        Assert.Contains("<tfd:TimbreFiscalDigital", File.ReadAllText(ArchivoXML))
+        Assert.True(EsJPEG(ArchivoCBB))
+    End Sub
+
+    ''' <summary>These buttons send an empty UUID or reference, so the service's refusal shows.</summary>
+    <Theory>
+    <InlineData("Button_CancelarCFDi", "UUID vacío")>
+    <InlineData("Button_ObtenerPDF", "No se encontró el CFDI")>
+    <InlineData("Button_ObtenerXMLReferencia", "No se encontró el CFDI")>
+    <InlineData("Button_ObtenerXMLUUID", "No se encontró el CFDI")>
+    <InlineData("Button_EnviarCFDi", "No se encontró el CFDI")>
+    Public Sub BotonConClaveVacia_MuestraLaRespuestaDelServicio(boton As String, mensaje As String)
+        Dim texto = Pulsar(boton)
+
+        Assert.StartsWith("Operacion Exitosa: False", texto)
+        Assert.Contains(mensaje, texto)
+        Assert.False(File.Exists(ArchivoXML))
+    End Sub
+
+    <Fact>
+    Public Sub DatosSucursal_MuestraCertificadoYDatosFiscalesAntesDelEstado()
+        Dim texto = Pulsar("Button_ObtenerDatosSucursal")
+
+        Assert.StartsWith("2023-06-01T09:30:002027-06-01T09:30:0000001000000307654321" &
+                          "EPR010101AB3Ensayos y Pruebas del Centro S.A. de C.V.Operacion Exitosa: True", texto)
+    End Sub
+
+    <Fact>
+    Public Sub GenerarTicket_MuestraLaLigaConLaReferenciaYLuegoElEstado()
+        Dim texto = Pulsar("Button1")
+
+        Assert.Matches("^https://www\.pac-timbrado\.example/CFDI_FD_TEST/Presentacion/Ticket/FacturarTicket\.aspx\?id=TK\w+Operacion Exitosa: True", texto)
+        Assert.True(EsJPEG(ArchivoCBB))
+    End Sub
+
+End Class
