@@ -93,6 +93,25 @@ Public Class WSRemota32Tests
     End Sub
 
     <Fact>
+    Public Sub GenerarCFDIv32Escritorio_GastaUnCredito_YSinReceptorNoTimbra()
+        Dim comprobante As New WSRemota32.ComprobanteR With {.formaDePago = "Pago en una sola exhibición", .metodoDePago = "Efectivo",
+            .Moneda = "MXN", .subTotal = 100D, .total = 116D, .tipoDeComprobante = "ingreso",
+            .Receptor = New WSRemota32_Test.Receptor With {.rfc = "XAXX010101000", .nombre = "Cliente de Escritorio"},
+            .Conceptos = {New WSRemota32_Test.Concepto With {.cantidad = 1D, .unidad = "PZA", .descripcion = "Pieza", .valorUnitario = 100D, .importe = 100D}}}
+        Dim antes = cliente.ObtenerNumeroCreditos(Credenciales("DEMO320006FEL")).NumeroCreditos
+
+        Dim timbrado = cliente.GenerarCFDIv32Escritorio(Credenciales("DEMO320006FEL"), comprobante)
+        comprobante.Receptor = Nothing
+        Dim sinReceptor = cliente.GenerarCFDIv32Escritorio(Credenciales("DEMO320006FEL"), comprobante)
+
+        Assert.True(timbrado.OperacionExitosa, timbrado.ErrorGeneral)
+        Assert.Contains("rfc=""XAXX010101000""", timbrado.XML)
+        Assert.False(sinReceptor.OperacionExitosa)
+        Assert.Null(sinReceptor.XML)
+        Assert.Equal(antes - 1, cliente.ObtenerNumeroCreditos(Credenciales("DEMO320006FEL")).NumeroCreditos)
+    End Sub
+
+    <Fact>
     Public Sub GenerarCFDIv32_ConCredencialesInvalidas_NoTimbra()
         Dim respuesta = cliente.GenerarCFDIv32(Credenciales("DEMO320006FEL", "OTRA"), Comprobante("Prueba360"))
 
