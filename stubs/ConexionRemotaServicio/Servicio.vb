@@ -49,12 +49,14 @@ Public Class Servicio
     ''' not one of the contract's.
     ''' </summary>
     Public Function Ejecutar(operacion As String, peticion As XElement) As List(Of XElement)
+        If Not Operaciones.Contains(operacion) Then Return Nothing
         Dim credenciales = Hijo(peticion, "credenciales")
-        Dim cuenta = cuentas.FirstOrDefault(Function(c) c.Usuario = Valor(credenciales, "Usuario") AndAlso
-            c.Clave = Valor(credenciales, "Cuenta") AndAlso c.Password = Valor(credenciales, "Password"))
+        Dim usuario = Valor(credenciales, "Usuario")
+        Dim claveCuenta = Valor(credenciales, "Cuenta")
+        Dim password = Valor(credenciales, "Password")
+        Dim cuenta = cuentas.FirstOrDefault(Function(c) c.Usuario = usuario AndAlso c.Clave = claveCuenta AndAlso c.Password = password)
         Dim clave = If(Valor(peticion, "uuid"), Valor(peticion, "referencia"))
         Dim resultado As List(Of XElement)
-        If Not Operaciones.Contains(operacion) Then Return Nothing
         If cuenta Is Nothing Then
             resultado = Respuesta(False, "Credenciales inválidas")
         Else
@@ -84,7 +86,7 @@ Public Class Servicio
                         Respuesta(True, Nothing, New XElement(R + "XML", doc.XML), New XElement(R + "CBB", doc.CBB)))
             End Select
         End If
-        Console.WriteLine("{0} cuenta={1} clave={2} -> {3}", operacion, Valor(credenciales, "Cuenta"), clave,
+        Console.WriteLine("{0} cuenta={1} clave={2} -> {3}", operacion, claveCuenta, clave,
             If(resultado(0).Value = "true", "OK", resultado(1).Value))
         Return resultado
     End Function
@@ -107,8 +109,8 @@ Public Class Servicio
         Decimal.TryParse(Valor(comprobante, "total"), NumberStyles.Number, CultureInfo.InvariantCulture, total)
         doc.CBB = Cfdi.CodigoQR(String.Format(CultureInfo.InvariantCulture, "?re={0}&rr={1}&tt={2:0000000000.000000}&id={3}",
             cuenta.RFC, Valor(receptor, "RFC"), total, doc.UUID))
-        porUUID(cuenta.Clave & "|" & doc.UUID) = doc
-        If Not String.IsNullOrEmpty(doc.Referencia) Then porReferencia(cuenta.Clave & "|" & doc.Referencia) = doc
+        porUUID(Llave(cuenta, doc.UUID)) = doc
+        If Not String.IsNullOrEmpty(doc.Referencia) Then porReferencia(Llave(cuenta, doc.Referencia)) = doc
         clave = doc.UUID
         Return Respuesta(True, Nothing, New XElement(R + "XML", doc.XML), New XElement(R + "CBB", doc.CBB))
     End Function
@@ -116,7 +118,7 @@ Public Class Servicio
     Private Function GenerarTicket(cuenta As Cuenta, ticket As XElement, ByRef clave As String) As List(Of XElement)
         If Not Elementos(ticket, "Conceptos").Any() Then Return Respuesta(False, "El ticket no tiene conceptos")
         clave = "TK" & Guid.NewGuid().ToString("N").Substring(0, 10).ToUpperInvariant()
-        tickets(cuenta.Clave & "|" & clave) = ticket
+        tickets(Llave(cuenta, clave)) = ticket
         Return Respuesta(True, Nothing, New XElement(R + "Referencia", clave), New XElement(R + "CBBUrl", Cfdi.CodigoQR(clave)))
     End Function
 
@@ -159,8 +161,13 @@ Public Class Servicio
     Private Shared Function Buscar(indice As Dictionary(Of String, Documento), cuenta As Cuenta, clave As String) As Documento
         Dim doc As Documento = Nothing
         If String.IsNullOrEmpty(clave) Then Return Nothing
-        indice.TryGetValue(cuenta.Clave & "|" & clave, doc)
+        indice.TryGetValue(Llave(cuenta, clave), doc)
         Return doc
+    End Function
+
+    ''' <summary>Documents and tickets are kept per account, so each account sees only its own.</summary>
+    Private Shared Function Llave(cuenta As Cuenta, clave As String) As String
+        Return cuenta.Clave & "|" & clave
     End Function
 
     Private Shared Function NoEncontrado(clave As String) As List(Of XElement)
@@ -169,12 +176,12 @@ Public Class Servicio
 
     ''' <summary>
     ''' OperacionExitosa, ErrorGeneral and ErrorDetallado come first in every response class;
-    ''' members left as Nothing are not sent.
+    ''' an ErrorGeneral of Nothing and members not passed are not sent.
     ''' </summary>
     Private Shared Function Respuesta(exitosa As Boolean, errorGeneral As String, ParamArray resto() As XElement) As List(Of XElement)
         Dim miembros As New List(Of XElement) From {New XElement(R + "OperacionExitosa", If(exitosa, "true", "false"))}
         If errorGeneral IsNot Nothing Then miembros.Add(New XElement(R + "ErrorGeneral", errorGeneral))
-        miembros.AddRange(resto.Where(Function(m) m IsNot Nothing))
+        miembros.AddRange(resto)
         Return miembros
     End Function
 
