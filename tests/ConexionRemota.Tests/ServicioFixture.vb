@@ -1,6 +1,7 @@
 Imports System.Configuration
 Imports System.IO
 Imports System.ServiceModel.Configuration
+Imports System.Xml.Linq
 Imports ConexionRemotaServicio
 Imports Xunit
 
@@ -32,3 +33,12 @@ End Class
 Public Class ServicioCollection
     Implements ICollectionFixture(Of ServicioFixture)
 End Class
+
+Friend Module Timbre
+
+    ''' <summary>The UUID of the TimbreFiscalDigital of a stamped CFDI.</summary>
+    Function UUID(xml As String) As String
+        Return XDocument.Parse(xml).Descendants(XName.Get("TimbreFiscalDigital", "http://www.sat.gob.mx/TimbreFiscalDigital")).Single().@UUID
+    End Function
+
+End Module

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Text
-Imports System.Xml.Linq
 Imports ConexionRemota.WSRemota32_Test
 Imports Xunit
 
@@ -23,10 +22,6 @@ Public Class WSRemota32TestTests
             .Receptor = New ReceptorR With {.RFC = "XAXX010101000", .Nombre = "Cliente de Prueba"},
             .Conceptos = {New ConceptoR With {.cantidad = 1D, .unidad = "NO APLICA", .descripcion = "Servicio",
                                               .valorUnitario = 100D, .importe = 100D}}}
-    End Function
-
-    Private Shared Function UUID(xml As String) As String
-        Return XDocument.Parse(xml).Descendants(XName.Get("TimbreFiscalDigital", "http://www.sat.gob.mx/TimbreFiscalDigital")).Single().@UUID
     End Function
 
     <Fact>

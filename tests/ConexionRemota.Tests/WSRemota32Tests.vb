@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Text
-Imports System.Xml.Linq
 Imports Xunit
 
 ''' <summary>The WSRemota32 client against the stand-in, with documents that a stamp returns.</summary>
@@ -25,10 +24,6 @@ Public Class WSRemota32Tests
             .Receptor = New WSRemota32.ReceptorR With {.RFC = "XAXX010101000", .Nombre = "Cliente de Prueba"},
             .Conceptos = {New WSRemota32.ConceptoR With {.cantidad = 1D, .unidad = "NO APLICA", .descripcion = "Servicio",
                                                          .valorUnitario = 100D, .importe = 100D}}}
-    End Function
-
-    Private Shared Function UUID(xml As String) As String
-        Return XDocument.Parse(xml).Descendants(XName.Get("TimbreFiscalDigital", "http://www.sat.gob.mx/TimbreFiscalDigital")).Single().@UUID
     End Function
 
     ''' <summary>Stamps a new CFDI for DEMO320006FEL and answers the stamp.</summary>
