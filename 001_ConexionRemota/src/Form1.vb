@@ -42,14 +42,14 @@ Public Class Form1
 
         Traslados = New List(Of WSRemota32.DetalleTraslado)
         ConceptoEmitir = New WSRemota32.ConceptoR()
-        ' Here importe equals cantidad times valorUnitario, 1 × 100.3 = 100.3. Keep the three in
+        ' Here importe equals cantidad times valorUnitario, 1 × 100 = 100. Keep the three in
         ' step when changing any of them.
         ConceptoEmitir.cantidad = 1D
         ConceptoEmitir.noIdentificacion = "234234"
         ConceptoEmitir.unidad = "NO APLICA"
         ConceptoEmitir.descripcion = "DESCRIPCION PRUEBA 1"
-        ConceptoEmitir.valorUnitario = 100.3D
-        ConceptoEmitir.importe = 100.3D
+        ConceptoEmitir.valorUnitario = 100D
+        ConceptoEmitir.importe = 100D
         ' DetalleConcepto is created before its TipoCalculo and Traslados are set.
         ConceptoEmitir.DetalleConcepto = New WSRemota32.DetallesConcepto
         ConceptoEmitir.DetalleConcepto.TipoCalculo = WSRemota32.TipoCalculoPartida.PARTIDA
@@ -59,7 +59,7 @@ Public Class Form1
         traslado1.impuesto = "IVA"
         ' The rate is written as the percentage 16, not as the fraction 0.16.
         traslado1.tasa = 16D
-        traslado1.importe = 2.5D
+        traslado1.importe = 16D
 
         Traslados.Add(traslado1)
 
@@ -86,7 +86,7 @@ Public Class Form1
         Traslado.NombreImpuesto = "IVA 16%"
         Traslado.Impuesto = "IVA"
         Traslado.Tasa = 16D
-        Traslado.Importe = 2.5D
+        Traslado.Importe = 16D
 
         ListadoTraslados.Add(Traslado)
         ComprobanteEmitir.Impuestos.Traslados = ListadoTraslados.ToArray()
@@ -297,8 +297,8 @@ Public Class Form1
         ConceptoEmitir.noIdentificacion = "234234"
         ConceptoEmitir.unidad = "NO APLICA"
         ConceptoEmitir.descripcion = "DESCRIPCION PRUEBA 1"
-        ConceptoEmitir.valorUnitario = 100.3D
-        ConceptoEmitir.importe = 100.3D
+        ConceptoEmitir.valorUnitario = 100D
+        ConceptoEmitir.importe = 100D
         ConceptoEmitir.DetalleConcepto = New WSRemota32.DetallesConcepto
         ConceptoEmitir.DetalleConcepto.TipoCalculo = WSRemota32.TipoCalculoPartida.PARTIDA
 
@@ -318,7 +318,7 @@ Public Class Form1
         Traslado.NombreImpuesto = "IVA 16%"
         Traslado.Impuesto = "IVA"
         Traslado.Tasa = 16D
-        Traslado.Importe = 2.5D
+        Traslado.Importe = 16D
 
         ListadoTraslados.Add(Traslado)
         ComprobanteEmitir.Impuestos.Traslados = ListadoTraslados.ToArray()

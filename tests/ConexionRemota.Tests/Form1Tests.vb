@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Windows.Forms
+Imports System.Xml.Linq
 Imports Xunit
 
 ''' <summary>Each button of Form1, clicked on the shown form against the stand-in.</summary>
@@ -35,6 +36,14 @@ Public Class Form1Tests
         Assert.Contains("XML Incluido", texto)
         Assert.Contains("<tfd:TimbreFiscalDigital", File.ReadAllText(ArchivoXML))
         Assert.True(EsJPEG(ArchivoCBB))
+
+        ' The concepts add up to the subtotal, and the traslado is its tax at the rate, as declared.
+        Dim cfdi As XNamespace = "http://www.sat.gob.mx/cfd/3"
+        Dim comprobante = XDocument.Parse(File.ReadAllText(ArchivoXML)).Root
+        Dim traslado = comprobante.Descendants(cfdi + "Traslado").Single()
+        Assert.Equal(CDec(comprobante.Attribute("subTotal")), comprobante.Descendants(cfdi + "Concepto").Sum(Function(c) CDec(c.Attribute("importe"))))
+        Assert.Equal(CDec(comprobante.Attribute("subTotal")) * CDec(traslado.Attribute("tasa")) / 100D, CDec(traslado.Attribute("importe")))
+        Assert.Equal(CDec(comprobante.Element(cfdi + "Impuestos").Attribute("totalImpuestosTrasladados")), CDec(traslado.Attribute("importe")))
     End Sub
 
     ''' <summary>These buttons send an empty UUID or reference, so the service's refusal shows.</summary>
