@@ -100,20 +100,20 @@ Public Class Form1
         'Manejo de la respuesta 
         Dim Respuesta As New StringBuilder()
 
-        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaTimbrado.OperacionExitosa, ControlChars.Cr)
-        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaTimbrado.ErrorGeneral, ControlChars.Cr)
-        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaTimbrado.ErrorDetallado, ControlChars.Cr)
+        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaTimbrado.OperacionExitosa, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaTimbrado.ErrorGeneral, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaTimbrado.ErrorDetallado, ControlChars.CrLf)
 
         'Si se genero el timbre, guardamos los archivos del XML y la imagen del CBB
         If RespuestaTimbrado.XML IsNot Nothing Then
-            Respuesta.AppendFormat("XML Incluido {0}", ControlChars.Cr)
+            Respuesta.AppendFormat("XML Incluido {0}", ControlChars.CrLf)
             ' WriteAllText replaces any existing file. The XML-by-reference and XML-by-UUID
             ' handlers write the same file name, so the last call wins.
             File.WriteAllText(String.Concat(AppDomain.CurrentDomain.BaseDirectory, "\MiXML_Timbrado_WS32Nueva.xml"), RespuestaTimbrado.XML)
         End If
 
         If RespuestaTimbrado.CBB IsNot Nothing Then
-            Respuesta.AppendFormat("CBB Incluido {0}", ControlChars.Cr)
+            Respuesta.AppendFormat("CBB Incluido {0}", ControlChars.CrLf)
             ' CBB arrives as Base64 text. If it is not valid Base64, FromBase64String throws and
             ' the handler ends before the text box is updated.
             File.WriteAllBytes(String.Concat(AppDomain.CurrentDomain.BaseDirectory, "\CBBGenerado.jpg"), Convert.FromBase64String(RespuestaTimbrado.CBB))
@@ -141,9 +141,9 @@ Public Class Form1
         'Manejo de la respuesta 
         Dim Respuesta As New StringBuilder()
 
-        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaTimbrado.OperacionExitosa, ControlChars.Cr)
-        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaTimbrado.ErrorGeneral, ControlChars.Cr)
-        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaTimbrado.ErrorDetallado, ControlChars.Cr)
+        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaTimbrado.OperacionExitosa, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaTimbrado.ErrorGeneral, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaTimbrado.ErrorDetallado, ControlChars.CrLf)
 
         TextBox_RespuestaServicio.Text = Respuesta.ToString()
     End Sub
@@ -156,13 +156,13 @@ Public Class Form1
         'Manejo de la respuesta 
         Dim Respuesta As New StringBuilder()
 
-        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaOperacion.OperacionExitosa, ControlChars.Cr)
-        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaOperacion.ErrorGeneral, ControlChars.Cr)
-        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaOperacion.ErrorDetallado, ControlChars.Cr)
+        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaOperacion.OperacionExitosa, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaOperacion.ErrorGeneral, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaOperacion.ErrorDetallado, ControlChars.CrLf)
 
         ' PDF is Base64 text decoded to bytes. Each call overwrites PDFGenerado.pdf.
         If RespuestaOperacion.PDF IsNot Nothing Then
-            Respuesta.AppendFormat("PDF Incluido {0}", ControlChars.Cr)
+            Respuesta.AppendFormat("PDF Incluido {0}", ControlChars.CrLf)
             File.WriteAllBytes(String.Concat(AppDomain.CurrentDomain.BaseDirectory, "\PDFGenerado.pdf"), Convert.FromBase64String(RespuestaOperacion.PDF))
         End If
         TextBox_RespuestaServicio.Text = Respuesta.ToString()
@@ -179,9 +179,9 @@ Public Class Form1
         Respuesta = ServicioRemota.ObtenerDatosSucursal(CredencialesRemotas)
 
         Dim Mensaje As New StringBuilder()
-        Mensaje.AppendFormat("Operacion Exitosa: {0}{1}", Respuesta.OperacionExitosa, ControlChars.Cr)
-        Mensaje.AppendFormat("Error General: {0}{1}", Respuesta.ErrorGeneral, ControlChars.Cr)
-        Mensaje.AppendFormat("Error Detallado: {0}{1}", Respuesta.ErrorDetallado, ControlChars.Cr)
+        Mensaje.AppendFormat("Operacion Exitosa: {0}{1}", Respuesta.OperacionExitosa, ControlChars.CrLf)
+        Mensaje.AppendFormat("Error General: {0}{1}", Respuesta.ErrorGeneral, ControlChars.CrLf)
+        Mensaje.AppendFormat("Error Detallado: {0}{1}", Respuesta.ErrorDetallado, ControlChars.CrLf)
 
         ' Either block may be absent from the reply, and reading a member of Nothing would throw
         ' NullReferenceException.
@@ -212,17 +212,17 @@ Public Class Form1
         Dim RespuestaOperacion As New WSRemota32.RespuestaOperacion()
         RespuestaOperacion = ServicioRemota.ObtenerXMLPorReferencia(CredencialesRemotas, "")
         Dim Respuesta As New StringBuilder()
-        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaOperacion.OperacionExitosa, ControlChars.Cr)
-        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaOperacion.ErrorGeneral, ControlChars.Cr)
-        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaOperacion.ErrorDetallado, ControlChars.Cr)
+        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaOperacion.OperacionExitosa, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaOperacion.ErrorGeneral, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaOperacion.ErrorDetallado, ControlChars.CrLf)
 
         If RespuestaOperacion.XML IsNot Nothing Then
-            Respuesta.AppendFormat("XML Incluido {0}", ControlChars.Cr)
+            Respuesta.AppendFormat("XML Incluido {0}", ControlChars.CrLf)
             File.WriteAllText(String.Concat(AppDomain.CurrentDomain.BaseDirectory, "\MiXML_Timbrado_WS32Nueva.xml"), RespuestaOperacion.XML)
         End If
 
         If RespuestaOperacion.CBB IsNot Nothing Then
-            Respuesta.AppendFormat("CBB Incluido {0}", ControlChars.Cr)
+            Respuesta.AppendFormat("CBB Incluido {0}", ControlChars.CrLf)
             File.WriteAllBytes(String.Concat(AppDomain.CurrentDomain.BaseDirectory, "\CBBGenerado.jpg"), Convert.FromBase64String(RespuestaOperacion.CBB))
         End If
         TextBox_RespuestaServicio.Text = Respuesta.ToString()
@@ -237,17 +237,17 @@ Public Class Form1
         Dim RespuestaOperacion As New WSRemota32.RespuestaOperacion()
         RespuestaOperacion = ServicioRemota.ObtenerXMLPorUUID(CredencialesRemotas, "")
         Dim Respuesta As New StringBuilder()
-        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaOperacion.OperacionExitosa, ControlChars.Cr)
-        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaOperacion.ErrorGeneral, ControlChars.Cr)
-        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaOperacion.ErrorDetallado, ControlChars.Cr)
+        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaOperacion.OperacionExitosa, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaOperacion.ErrorGeneral, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaOperacion.ErrorDetallado, ControlChars.CrLf)
 
         If RespuestaOperacion.XML IsNot Nothing Then
-            Respuesta.AppendFormat("XML Incluido {0}", ControlChars.Cr)
+            Respuesta.AppendFormat("XML Incluido {0}", ControlChars.CrLf)
             File.WriteAllText(String.Concat(AppDomain.CurrentDomain.BaseDirectory, "\MiXML_Timbrado_WS32Nueva.xml"), RespuestaOperacion.XML)
         End If
 
         If RespuestaOperacion.CBB IsNot Nothing Then
-            Respuesta.AppendFormat("CBB Incluido {0}", ControlChars.Cr)
+            Respuesta.AppendFormat("CBB Incluido {0}", ControlChars.CrLf)
             File.WriteAllBytes(String.Concat(AppDomain.CurrentDomain.BaseDirectory, "\CBBGenerado.jpg"), Convert.FromBase64String(RespuestaOperacion.CBB))
         End If
         TextBox_RespuestaServicio.Text = Respuesta.ToString()
@@ -260,9 +260,9 @@ Public Class Form1
         RespuestaOperacion = ServicioRemota.EnviarCFDI(CredencialesRemotas, "", "")
 
         Dim Respuesta As New StringBuilder()
-        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaOperacion.OperacionExitosa, ControlChars.Cr)
-        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaOperacion.ErrorGeneral, ControlChars.Cr)
-        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaOperacion.ErrorDetallado, ControlChars.Cr)
+        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaOperacion.OperacionExitosa, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaOperacion.ErrorGeneral, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaOperacion.ErrorDetallado, ControlChars.CrLf)
 
         TextBox_RespuestaServicio.Text = Respuesta.ToString()
     End Sub
@@ -331,14 +331,14 @@ Public Class Form1
         'Manejo de la respuesta 
         Dim Respuesta As New StringBuilder()
 
-        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaTimbrado.OperacionExitosa, ControlChars.Cr)
-        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaTimbrado.ErrorGeneral, ControlChars.Cr)
-        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaTimbrado.ErrorDetallado, ControlChars.Cr)
+        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaTimbrado.OperacionExitosa, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaTimbrado.ErrorGeneral, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaTimbrado.ErrorDetallado, ControlChars.CrLf)
 
         ' CBBUrl is decoded as Base64 and written as image bytes to the same CBBGenerado.jpg the
         ' emit handler uses.
         If RespuestaTimbrado.CBBUrl IsNot Nothing Then
-            Respuesta.AppendFormat("CBBUrl Incluido {0}", ControlChars.Cr)
+            Respuesta.AppendFormat("CBBUrl Incluido {0}", ControlChars.CrLf)
             File.WriteAllBytes(String.Concat(AppDomain.CurrentDomain.BaseDirectory, "\CBBGenerado.jpg"), Convert.FromBase64String(RespuestaTimbrado.CBBUrl))
         End If
 
