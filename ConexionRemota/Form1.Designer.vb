@@ -30,7 +30,7 @@ Partial Class Form1
         Me.Button_ObtenerXMLReferencia = New System.Windows.Forms.Button()
         Me.Button_ObtenerXMLUUID = New System.Windows.Forms.Button()
         Me.Button_EnviarCFDi = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button_GenerarTicket = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Button_EmitirCFDi
@@ -104,21 +104,21 @@ Partial Class Form1
         Me.Button_EnviarCFDi.Text = "Enviar"
         Me.Button_EnviarCFDi.UseVisualStyleBackColor = True
         '
-        'Button1
+        'Button_GenerarTicket
         '
-        Me.Button1.Location = New System.Drawing.Point(13, 216)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(117, 23)
-        Me.Button1.TabIndex = 8
-        Me.Button1.Text = "Generar Ticket"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button_GenerarTicket.Location = New System.Drawing.Point(13, 216)
+        Me.Button_GenerarTicket.Name = "Button_GenerarTicket"
+        Me.Button_GenerarTicket.Size = New System.Drawing.Size(117, 23)
+        Me.Button_GenerarTicket.TabIndex = 8
+        Me.Button_GenerarTicket.Text = "Generar Ticket"
+        Me.Button_GenerarTicket.UseVisualStyleBackColor = True
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(723, 283)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button_GenerarTicket)
         Me.Controls.Add(Me.Button_EnviarCFDi)
         Me.Controls.Add(Me.Button_ObtenerXMLUUID)
         Me.Controls.Add(Me.Button_ObtenerXMLReferencia)
@@ -141,6 +141,6 @@ Partial Class Form1
     Friend WithEvents Button_ObtenerXMLReferencia As System.Windows.Forms.Button
     Friend WithEvents Button_ObtenerXMLUUID As System.Windows.Forms.Button
     Friend WithEvents Button_EnviarCFDi As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button_GenerarTicket As System.Windows.Forms.Button
 
 End Class

@@ -132,18 +132,18 @@ Public Class Form1
         'Definimos las credenciales para poder autenticarnos. Contactar al administrador del servicio para obtener las credenciales.
         Dim CredencialesRemotas As New WSRemota32.Credenciales() With {.Usuario = "DEMO010101000", .Cuenta = "DEMO010101000", .Password = "YOUR_PASSWORD"}
         'Definimos la respuesta a recibir
-        Dim RespuestaTimbrado As New WSRemota32.RespuestaCancelacionR()
+        Dim RespuestaCancelacion As New WSRemota32.RespuestaCancelacionR()
         'Hacemos el llamado al servicio
         Dim uuids As New List(Of String)
         ' CancelarCFDIs takes an array, so each UUID to cancel goes in as one entry of this list.
         uuids.Add("")
-        RespuestaTimbrado = ServicioRemota.CancelarCFDIs(CredencialesRemotas, uuids.ToArray)
+        RespuestaCancelacion = ServicioRemota.CancelarCFDIs(CredencialesRemotas, uuids.ToArray)
         'Manejo de la respuesta 
         Dim Respuesta As New StringBuilder()
 
-        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaTimbrado.OperacionExitosa, ControlChars.CrLf)
-        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaTimbrado.ErrorGeneral, ControlChars.CrLf)
-        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaTimbrado.ErrorDetallado, ControlChars.CrLf)
+        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaCancelacion.OperacionExitosa, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaCancelacion.ErrorGeneral, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaCancelacion.ErrorDetallado, ControlChars.CrLf)
 
         TextBox_RespuestaServicio.Text = Respuesta.ToString()
     End Sub
@@ -271,7 +271,7 @@ Public Class Form1
     ''' Builds the same invoice as the emit handler but without a Receptor or concept-level
     ''' traslados, then calls GenerarTicket instead of stamping.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button_GenerarTicket_Click(sender As Object, e As EventArgs) Handles Button_GenerarTicket.Click
         'Creamos la instancia al cliente para conectarnos a los servicios
         Dim ServicioRemota As New WSRemota32.ConexionRemotaSoapClient()
         'Definimos las credenciales para poder autenticarnos. Contactar al administrador del servicio para obtener las credenciales.
@@ -325,27 +325,27 @@ Public Class Form1
 
         ComprobanteEmitir.Referencia = "Prueba360"
         'Definimos la respuesta a recibir
-        Dim RespuestaTimbrado As New WSRemota32.RespuestaTicket()
+        Dim RespuestaTicket As New WSRemota32.RespuestaTicket()
         'Hacemos el llamado al servicio
-        RespuestaTimbrado = ServicioRemota.GenerarTicket(CredencialesRemotas, ComprobanteEmitir)
+        RespuestaTicket = ServicioRemota.GenerarTicket(CredencialesRemotas, ComprobanteEmitir)
         'Manejo de la respuesta 
         Dim Respuesta As New StringBuilder()
 
-        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaTimbrado.OperacionExitosa, ControlChars.CrLf)
-        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaTimbrado.ErrorGeneral, ControlChars.CrLf)
-        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaTimbrado.ErrorDetallado, ControlChars.CrLf)
+        Respuesta.AppendFormat("Operacion Exitosa: {0}{1}", RespuestaTicket.OperacionExitosa, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error General: {0}{1}", RespuestaTicket.ErrorGeneral, ControlChars.CrLf)
+        Respuesta.AppendFormat("Error Detallado: {0}{1}", RespuestaTicket.ErrorDetallado, ControlChars.CrLf)
 
         ' CBBUrl is decoded as Base64 and written as image bytes to the same CBBGenerado.jpg the
         ' emit handler uses.
-        If RespuestaTimbrado.CBBUrl IsNot Nothing Then
+        If RespuestaTicket.CBBUrl IsNot Nothing Then
             Respuesta.AppendFormat("CBBUrl Incluido {0}", ControlChars.CrLf)
-            File.WriteAllBytes(String.Concat(AppDomain.CurrentDomain.BaseDirectory, "\CBBGenerado.jpg"), Convert.FromBase64String(RespuestaTimbrado.CBBUrl))
+            File.WriteAllBytes(String.Concat(AppDomain.CurrentDomain.BaseDirectory, "\CBBGenerado.jpg"), Convert.FromBase64String(RespuestaTicket.CBBUrl))
         End If
 
-        If RespuestaTimbrado.Referencia IsNot Nothing Then
+        If RespuestaTicket.Referencia IsNot Nothing Then
             ' The reference is placed raw into the id query parameter, without URL encoding.
             ' Earlier text in the box is kept.
-            TextBox_RespuestaServicio.Text = TextBox_RespuestaServicio.Text & "https://www.pac-timbrado.example/CFDI_FD_TEST/Presentacion/Ticket/FacturarTicket.aspx?id=" & RespuestaTimbrado.Referencia
+            TextBox_RespuestaServicio.Text = TextBox_RespuestaServicio.Text & "https://www.pac-timbrado.example/CFDI_FD_TEST/Presentacion/Ticket/FacturarTicket.aspx?id=" & RespuestaTicket.Referencia
         End If
 
         ' The status lines follow the link directly with no line break, and everything already on

@@ -71,7 +71,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub GenerarTicket_MuestraLaLigaConLaReferenciaYLuegoElEstado()
-        Dim texto = Pulsar("Button1")
+        Dim texto = Pulsar("Button_GenerarTicket")
 
         Assert.Matches("^https://www\.pac-timbrado\.example/CFDI_FD_TEST/Presentacion/Ticket/FacturarTicket\.aspx\?id=TK\w+Operacion Exitosa: True", texto)
         Assert.True(EsJPEG(ArchivoCBB))
